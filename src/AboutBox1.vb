@@ -1,0 +1,14 @@
+Public NotInheritable Class AboutBox1
+
+    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Titel und Version kommen aus den Assembly-Informationen des Programms.
+        Me.Text = "Info über " & My.Application.Info.Title
+        LabelProductName.Text = My.Application.Info.Title
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+
+End Class

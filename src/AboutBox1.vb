@@ -1,7 +1,7 @@
 Public NotInheritable Class AboutBox1
 
     Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Titel und Version kommen aus den Assembly-Informationen des Programms.
+        ' Title and version come from the program's assembly information.
         Me.Text = "Info über " & My.Application.Info.Title
         LabelProductName.Text = My.Application.Info.Title
         LabelVersion.Text = "Version " & My.Application.Info.Version.ToString

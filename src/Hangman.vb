@@ -55,7 +55,8 @@ Public Class Hangman
                 ' Each stage picture sits at the same spot, so all are hidden first and only the
                 ' current one is shown. Leicht starts at PictureBox2 and allows 9 misses, Mittel
                 ' starts at PictureBox3 with 8, and Schwierig starts at PictureBox4 with 7. All
-                ' three end on PictureBox10.
+                ' three end on PictureBox10, also past a limit that a level changed during the round
+                ' has lowered.
                 If ComboBoxAuswahl.SelectedItem = "Leicht" Then
                     Select Case fehlwert
                         Case 1
@@ -99,7 +100,7 @@ Public Class Hangman
                             PictureBox8.Visible = True
                         Case 7
                             PictureBox9.Visible = True
-                        Case 8
+                        Case Is >= 8
                             PictureBox10.Visible = True
                             MsgBox("Ende erreicht mit " & fehlwert & " Fehlversuchen")
                             init()
@@ -120,7 +121,7 @@ Public Class Hangman
                             PictureBox8.Visible = True
                         Case 6
                             PictureBox9.Visible = True
-                        Case 7
+                        Case Is >= 7
                             PictureBox10.Visible = True
                             MsgBox("Ende erreicht mit " & fehlwert & " Fehlversuchen")
                             init()

@@ -108,6 +108,24 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub Limit_LevelChangedDuringTheRound_EndsTheRoundPastTheNewLevelsLimit()
+        Using game As New GameWindow()
+            game.Find(Of CheckBox)("CheckBox1").Checked = True
+            game.Go()
+            Dim misses = game.Misses()
+            For miss = 0 To 7
+                game.Guess(misses(miss))
+            Next
+            game.Find(Of ComboBox)("ComboBoxAuswahl").SelectedItem = "Schwierig"
+
+            game.Guess(misses(8))
+
+            Assert.Equal({"Ende erreicht mit 9 Fehlversuchen"}, game.Messages)
+            Assert.Equal("PictureBox10", game.PictureAtMessage)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NoLimit_MissesDrawNothingAndNeverEndTheRound()
         Using game As New GameWindow()
             game.Go()

@@ -7,7 +7,7 @@ Public Class Hangman
     Dim fehlwert As Integer
     Dim limit_gesetzt As Char
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA.Click, ButtonB.Click, ButtonC.Click, ButtonD.Click, ButtonE.Click, ButtonF.Click, ButtonH.Click, ButtonG.Click, ButtonI.Click, ButtonJ.Click, ButtonK.Click, ButtonL.Click, ButtonM.Click, ButtonN.Click, ButtonO.Click, ButtonP.Click, ButtonQ.Click, ButtonR.Click, ButtonS.Click, ButtonT.Click, ButtonU.Click, ButtonV.Click, ButtonX.Click, ButtonW.Click, ButtonY.Click, ButtonZ.Click, ButtonÄ.Click, ButtonÖ.Click, ButtonÜ.Click
+    Private Sub Buchstabe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA.Click, ButtonB.Click, ButtonC.Click, ButtonD.Click, ButtonE.Click, ButtonF.Click, ButtonH.Click, ButtonG.Click, ButtonI.Click, ButtonJ.Click, ButtonK.Click, ButtonL.Click, ButtonM.Click, ButtonN.Click, ButtonO.Click, ButtonP.Click, ButtonQ.Click, ButtonR.Click, ButtonS.Click, ButtonT.Click, ButtonU.Click, ButtonV.Click, ButtonX.Click, ButtonW.Click, ButtonY.Click, ButtonZ.Click, ButtonÄ.Click, ButtonÖ.Click, ButtonÜ.Click
 
         ' laenge stays 0 until init has loaded a word, so clicks before GO do nothing.
         If laenge = 0 Then
@@ -208,7 +208,7 @@ Public Class Hangman
             Label3.Text = Label3.Text & "_ "
         Next
 
-        ' Black clears the red "already guessed" mark that Button1_Click checks.
+        ' Black clears the red "already guessed" mark that Buchstabe_Click checks.
         ButtonA.ForeColor = Color.Black
         ButtonA.Cursor = Cursors.Default
         ButtonB.ForeColor = Color.Black

@@ -186,15 +186,11 @@ Public Class Hangman
         If kompletttext = "" Then
             Exit Sub
         End If
-        Dim raet As String
-        raet = kompletttext
         ' Entries have the form "WORD,CATEGORY". Index 1 is the category hint, and an entry
         ' without a comma has no index 1.
-        Dim Worttrenn() As String = raet.Split(",")
+        Dim Worttrenn() As String = kompletttext.Split(",")
 
-        Dim Ausgabe As String
-        Ausgabe = Worttrenn(1)
-        Label9.Text = Ausgabe
+        Label9.Text = Worttrenn(1)
         kompletttext = Worttrenn(0)
 
 

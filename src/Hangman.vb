@@ -276,9 +276,9 @@ Public Class Hangman
 
     Private Sub LinkLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel1.Click
         ' A failure to open the browser is ignored.
-        On Error GoTo L0 ' Bei Auftreten eines Fehlers Routine L0 aufrufen
+        On Error GoTo Ende ' Bei Auftreten eines Fehlers ans Ende springen
         System.Diagnostics.Process.Start("http://www.spieleseite.example")
-L0:
+Ende:
     End Sub
     Public Sub bilder_ausblenden()
         PictureBox1.Visible = False
